@@ -1,5 +1,6 @@
 using Microsoft.VisualBasic;
 using System.Data;
+using System.IO;
 using System.Runtime.CompilerServices;
 using System.Security.Cryptography;
 using System.Text;
@@ -91,6 +92,25 @@ namespace Controller_Text
             //共有キーと初期化ベクタを生成する
             key = deriveBytes.GetBytes(keySize / 8);
             iv = deriveBytes.GetBytes(blockSize / 8);
+        }
+
+        //***** ファイルを復号化する
+        public static void DecryptFile(string inFile, string outFile, string password)
+        {
+            var rijndael = new RijndaelManaged();
+            byte[] key = null;
+            byte[] iv = null;
+            GenerateKeyFromPassword(password, rijndael.KeySize, ref key, rijndael.BlockSize, ref iv);
+            rijndael.Key = key;
+            rijndael.IV = iv;
+
+            using (var inFs = new FileStream(inFile, FileMode.Open, FileAccess.Read))
+            using (var cryptStrm = new CryptoStream(inFs, rijndael.CreateDecryptor(), CryptoStreamMode.Read))
+            using (var outFs = new FileStream(outFile, FileMode.Create, FileAccess.Write))
+            {
+                cryptStrm.CopyTo(outFs);
+            }
+            rijndael.Clear();
         }
     }
 }

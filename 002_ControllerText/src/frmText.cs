@@ -88,6 +88,8 @@ namespace Controller_Text
                     myDouble = Math.Round(Conversion.Val(b[0]));
                     fileName = b[1];
                     hisCall = b[2];
+                    Module1.stFileName = fileName;
+                    Module1.stHisCall = hisCall;
                     snr = b[3];
                     text = b[4];
 
