@@ -14,7 +14,8 @@ using Xunit;
 // lets the form's timers run until it closes.
 public class FrmTextTests : IDisposable
 {
-    private readonly string folder = Path.Combine(Path.GetTempPath(), "ctext-" + Guid.NewGuid().ToString("N"));
+    private readonly string root = Path.Combine(Path.GetTempPath(), "ctext-" + Guid.NewGuid().ToString("N"));
+    private readonly string folder;
     private readonly HttpListener server = new HttpListener();
     private readonly string url;
     private int requests;
@@ -22,6 +23,7 @@ public class FrmTextTests : IDisposable
 
     public FrmTextTests()
     {
+        folder = Path.Combine(root, "work");
         foreach (var sub in new[] { "Tdata", "RecSomething", "Transient", "temp" })
             Directory.CreateDirectory(Path.Combine(folder, sub));
         var probe = new TcpListener(IPAddress.Loopback, 0);
@@ -49,7 +51,7 @@ public class FrmTextTests : IDisposable
     public void Dispose()
     {
         server.Close();
-        try { Directory.Delete(folder, true); } catch (IOException) { }
+        try { Directory.Delete(root, true); } catch (IOException) { }
     }
 
     private void AddJob(string name, string line)
@@ -113,7 +115,7 @@ public class FrmTextTests : IDisposable
         RunForm();
 
         Assert.Equal(0, requests);
-        Assert.False(File.Exists(Path.Combine(Path.GetDirectoryName(folder), "escaped.txt")));
+        Assert.False(File.Exists(Path.Combine(root, "escaped.txt")));
         Assert.False(File.Exists(Path.Combine(folder, "escaped.txt")));
         Assert.Empty(Directory.GetFiles(Path.Combine(folder, "Tdata")));
     }

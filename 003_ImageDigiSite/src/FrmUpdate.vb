@@ -16,7 +16,8 @@ Public Class FrmUpdate
         Try
             Dim client As WebClient = New WebClient
             client.Encoding = Encoding.Default
-            client.DownloadFile((dDigiSiteUpdate), (NewDigiSiteUpdate))
+            Dim data As Byte() = client.DownloadData((dDigiSiteUpdate))
+            File.WriteAllBytes((NewDigiSiteUpdate), data)
             client.Dispose()
         Catch ex As Exception
             ' A failed download is ignored, and any file already at NewDigiSiteUpdate is read
