@@ -47,12 +47,14 @@ Partial Public Class frmMain
 
                 If i = 1 Then
                     txMyCall.Text = s
+                    MyCall = s
                 End If
 
                 If i = 2 Then
                     ' Val reads the leading number and gives 0 for blank or non-numeric text. Only
                     ' a line starting with 1 sets the flag; anything else clears it. The same rule
                     ' holds for every on/off line below.
+                    stLang = If(Val(s) = 1, 1, 0)
                     If Val(s) = 1 Then
                         ckLang.Checked = True
                     Else
@@ -1124,7 +1126,7 @@ Partial Public Class frmMain
                 End If
 
                 If i = 8 Then
-                    CountryBColor = Val(s)
+                    CountryBColor = s
                 End If
 
                 If i = 9 Then

@@ -38,5 +38,19 @@ Public Class FrmUserRXFolder
         End If
 
     End Sub
+
+    ' The first line of Notify.cfg, as Set Folder writes it.
+    Private Sub LoadNotifyFolder()
+
+        Dim FilePath As String = DirConfig & "Notify.cfg"
+
+        If File.Exists(FilePath) Then
+            Dim Fp As New StreamReader(FilePath, System.Text.Encoding.Default)
+            DirNotify = Fp.ReadLine()
+            Fp.Close()
+            TxUserFolder.Text = DirNotify
+        End If
+
+    End Sub
  
 End Class
