@@ -39,7 +39,7 @@ Partial Public Class frmMakeGIF2
         Dim nnn As Integer
         Dim llx As Integer
 
-        Dim FmHeight(stCut) As Integer
+        Dim FmHeight(stCut) As Single
         Dim KX(30) As Integer
         Dim KY(30) As Integer
 
@@ -205,7 +205,8 @@ Partial Public Class frmMakeGIF2
             myBrush = New SolidBrush(txGifFont10.ForeColor)
             myBrushB = New SolidBrush(txGifFont10.BackColor)
 
-            ' Each frame's font size grows linearly. For example, a size of 64 gives 4, 8, … 64.
+            ' Each frame's font size grows linearly. For example, a size of 64 gives 4, 8, … 64, and
+            ' a size of 8 gives 0.5, 1, … 8.
             DotPitch = Val(cmbFSize.Text) / stCut
 
             For i1 = 1 To stCut
@@ -230,6 +231,7 @@ Partial Public Class frmMakeGIF2
 
                     DXY2 = GIFOriginal.Width / picGif.Width
 
+                    If Not gr1 Is Nothing Then gr1.Dispose()
                     gr1 = Graphics.FromImage(GIFImg)
 
                 End If
@@ -249,6 +251,7 @@ Partial Public Class frmMakeGIF2
 
                     ' 長方形を描画
                     gr1.DrawRectangle(pen1, Gif6X2, Gif6Y2, imgRX2.Width, imgRX2.Height)
+                    pen1.Dispose()
                 End If
 
                 If CkLogo.Checked = True Then
@@ -405,6 +408,7 @@ Partial Public Class frmMakeGIF2
                     Dim srcRect As New Rectangle(0, 0, GIFImg.Width, nn4)
                     Dim destRect As New Rectangle(0, 0, srcRect.Width, srcRect.Height)
                     g.DrawImage(GIFImg, destRect, srcRect, GraphicsUnit.Pixel)
+                    g.Dispose()
 
                     picGif.Image = GIFImg
 
@@ -412,6 +416,7 @@ Partial Public Class frmMakeGIF2
                     ' names such as AnimeData3.jpg.
                     SaveFile = DirGifData & "AnimeData" & Trim(Str(i3)) & ".jpg"
                     NewGifImg.Save(SaveFile, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    NewGifImg.Dispose()
                     picGif.Refresh()
 
                 Else

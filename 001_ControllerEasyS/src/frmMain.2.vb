@@ -13,7 +13,7 @@ Partial Public Class frmMain
         ' failing file or value therefore does not stop the files read after it.
         On Error Resume Next
 
-        Dim fs As StreamReader = New StreamReader(Module1.DirInit, System.Text.Encoding.Default)
+        Dim fs As StreamReader = Nothing
         Dim s As String
         Dim i As Int32
         ' kind records which init file was opened: 0 for none, 1 for the current file, 2 for the

@@ -203,6 +203,7 @@ Partial Public Class frmMakeGIF2
                     LoadGif(DirSlide + stGifGazou)
                     GIFImg = GIFOriginal
                     picGif.Image = GIFImg
+                    gr.Dispose()
                     gr = Graphics.FromImage(GIFImg)
                 End If
 
@@ -225,6 +226,7 @@ Partial Public Class frmMakeGIF2
 
                     Dim pen7 As New Pen(System.Drawing.Color.White, 2)
                     gr.DrawRectangle(pen7, X2, Y2, GIFIMG9.Width, GIFIMG9.Height)
+                    pen7.Dispose()
                 End If
 
                 If CkLogo.Checked = True Then
@@ -359,21 +361,21 @@ Partial Public Class frmMakeGIF2
                             If iHeight1 > GIFImg.Height Then
                                 iHeight1 = GIFImg.Height
                             End If
-                            iWidth1 = NowWidth + WidthBack1
+                            iWidth1 = X1 + NowWidth + WidthBack1
                             If iWidth1 > GIFImg.Width Then
                                 iWidth1 = GIFImg.Width
                             End If
                         Case Else
                             iHeight1 = Y1 + NowHeight
-                            iWidth1 = NowWidth + WidthBack1
+                            iWidth1 = X1 + NowWidth + WidthBack1
                             If iWidth1 > GIFImg.Width Then
                                 iWidth1 = GIFImg.Width
                             End If
                     End Select
                     ' The full-text frame and the one after it use the frame-1 width plus the
-                    ' full-text width.
+                    ' full-text width, from the text's start.
                     If (i = LenStR) Or (i = LenStR + 1) Then
-                        iWidth1 = WidthBack2 + WidthBack1
+                        iWidth1 = X1 + WidthBack2 + WidthBack1
                     End If
 
 
@@ -385,6 +387,7 @@ Partial Public Class frmMakeGIF2
 
                     grA7.DrawImage(GIFImg, copyRect, topRect, _
                             GraphicsUnit.Pixel)
+                    grA7.Dispose()
 
 
                     picGif.Image = GIFImg
@@ -397,6 +400,7 @@ Partial Public Class frmMakeGIF2
                     ss1 = DirGifData & "AnimeData" & Trim(Str(i)) & ".jpg"
 
                     bmp6.Save(ss1, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    bmp6.Dispose()
                     picGif.Refresh()
                 Else
                     picGif.Image = GIFImg

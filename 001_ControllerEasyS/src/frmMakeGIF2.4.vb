@@ -113,9 +113,10 @@ Partial Public Class frmMakeGIF2
                 stImgTime = 0
             End If
             '-----------------------Gif
-            Dim sImage2 As FileStream = New FileStream(DirSlide + fbFile, FileMode.Open, FileAccess.Read)
+            ' The image reads its data from the stream for as long as it lives, so the stream is
+            ' a copy in memory that stays with it.
+            Dim sImage2 As MemoryStream = New MemoryStream(File.ReadAllBytes(DirSlide + fbFile))
             Dim bmSource As Bitmap = Image.FromStream(sImage2)
-            sImage2.Close()
             Select Case i
                 ' The frame factors rise from 0.02 to 1. Each one is paired with its reciprocal
                 ' for the second Enlarge pass, so the two always multiply to 1: 0.02 pairs with
@@ -167,6 +168,7 @@ Partial Public Class frmMakeGIF2
                 myGraphics.DrawImage(imgB62, R)
                 Dim R1 As New System.Drawing.Pen(Color.White, 2)
                 myGraphics.DrawRectangle(R1, Rx, Ry, imgB62.Width, imgB62.Height)
+                R1.Dispose()
             End If
             If CkLogo.Checked = True Then
                 Lx = CInt(Gif7x * Magnification)
@@ -270,6 +272,8 @@ Partial Public Class frmMakeGIF2
             picGif.Image = imgB(i)
             picGif.Image.Save(FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
             picGif.Refresh()
+            myGraphics.Dispose()
+            f.Dispose()
             ' This effect does not move the picture, so every frame gets a zero offset.
             imgShow(i) = imgB(i)
             If stImgTime = 1 Then imgTime(i) = 1 Else imgTime(i) = 0
@@ -372,11 +376,11 @@ Partial Public Class frmMakeGIF2
         Sy = CInt(Gif4Y * Magnification)
         Dim point1 As New PointF(Sx, Sy)
         '-------------------------------位移
-        Dim sImage3 As FileStream = New FileStream(DirSlide + fbFile, FileMode.Open, FileAccess.Read)
+        Dim sImage3 As MemoryStream = New MemoryStream(File.ReadAllBytes(DirSlide + fbFile))
         ' imgShift is loaded once and only feeds the coarse base. The base is rebuilt on every
-        ' frame, so drawing from earlier frames does not carry over.
+        ' frame, so drawing from earlier frames does not carry over. Its stream, a copy in memory,
+        ' stays with it, as the image reads from it while it lives.
         imgShift = Image.FromStream(sImage3)
-        sImage3.Close()
         '---------------
         pbWidth1 = PicRX.Width
         iWidth1 = PicRX.Image.Width
@@ -392,9 +396,8 @@ Partial Public Class frmMakeGIF2
                 stImgTime = 0
             End If
             '-----------------------Gif
-            Dim sImage1 As FileStream = New FileStream(DirSlide + fbFile, FileMode.Open, FileAccess.Read)
+            Dim sImage1 As MemoryStream = New MemoryStream(File.ReadAllBytes(DirSlide + fbFile))
             imgPaste = Image.FromStream(sImage1)           '重新装载---
-            sImage1.Close()
             MagnificationX = 0.02
             MagnificationR = 1 / MagnificationX
             imgDirect = Enlarge(imgShift, MagnificationX)           '2%
@@ -458,6 +461,7 @@ Partial Public Class frmMakeGIF2
                 myGraphics.DrawImage(imgB6, R1)
                 Dim R2 = New System.Drawing.Pen(Color.White, 2)
                 myGraphics.DrawRectangle(R2, Rx, Ry, imgB6.Width, imgB6.Height)
+                R2.Dispose()
             End If
             If CkLogo.Checked = True Then
                 Lx = CInt(Gif7x * Magnification)
@@ -556,6 +560,7 @@ Partial Public Class frmMakeGIF2
                 Dim rSource As Rectangle = New Rectangle(MoveX, MoveY, W, H)
                 Dim rDest As Rectangle = New Rectangle(0, 0, rSource.Width, rSource.Height)
                 g.DrawImage(bmsource, rDest, rSource, GraphicsUnit.Pixel)
+                g.Dispose()
             End If
             '------------------------
             ImgFile = DirGifData + "AnimeData" + Trim(Str(i)) + ".jpg"
@@ -566,11 +571,12 @@ Partial Public Class frmMakeGIF2
             End If
             picGif.Image.Save(ImgFile, System.Drawing.Imaging.ImageFormat.Jpeg)
             picGif.Refresh()
+            myGraphics.Dispose()
+            f.Dispose()
             ' The preview list is filled from the saved JPEG read back, so it shows each frame as
-            ' stored.
-            Dim sImage As FileStream = New FileStream(ImgFile, FileMode.Open, FileAccess.Read)
+            ' stored. The read-back image keeps its stream, a copy in memory, for its lifetime.
+            Dim sImage As MemoryStream = New MemoryStream(File.ReadAllBytes(ImgFile))
             imgCK = Image.FromStream(sImage)
-            sImage.Close()
             imgShow(i) = imgCK
             If stImgTime = 1 Then imgTime(i) = 1 Else imgTime(i) = 0
             ShiftX(i) = 0

@@ -4,8 +4,8 @@ Partial Public Class frmMakeGIF2
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' stScroll decides where the ScrollUD2 strip is cut. 0 cuts it from the left edge of the first
-    ''' picture; any other value cuts it from x equal to the current step offset.
+    ''' stScroll decides where the ScrollUD2 strip is cut. 0 cuts it from the top edge of the first
+    ''' picture; any other value cuts it from y equal to the current step offset.
     ''' </summary>
     Dim stScroll As Integer
 
@@ -154,19 +154,18 @@ Partial Public Class frmMakeGIF2
 
 
                 ' Both pictures are read from file again for every frame, because the previous
-                ' frame's bitmap was drawn on and is kept in imgShow.
-                Dim streamOriginal As System.IO.FileStream = _
-                    New System.IO.FileStream(DirSlide & BData, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+                ' frame's bitmap was drawn on and is kept in imgShow. Each keeps its stream, a copy
+                ' in memory, as an image reads from its stream while it lives.
+                Dim streamOriginal As System.IO.MemoryStream = _
+                    New System.IO.MemoryStream(System.IO.File.ReadAllBytes(DirSlide & BData))
                 Dim imgOriginal As Bitmap
                 imgOriginal = Bitmap.FromStream(streamOriginal)
-                streamOriginal.Close()
 
 
-                Dim streamTemp As System.IO.FileStream = _
-                    New System.IO.FileStream(DirSlide & BData2x, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+                Dim streamTemp As System.IO.MemoryStream = _
+                    New System.IO.MemoryStream(System.IO.File.ReadAllBytes(DirSlide & BData2x))
                 Dim imgTemp As Bitmap
                 imgTemp = Image.FromStream(streamTemp)
-                streamTemp.Close()
 
                 T1 = imgTemp.Width
                 T2 = imgTemp.Height
@@ -179,7 +178,7 @@ Partial Public Class frmMakeGIF2
 
                     Dim t1PaX As Integer
                     ' With a height of 480 the step is 48. At i = 3, T = 144, and a strip 336 high
-                    ' is cut from the first picture and drawn at (144, 0) over the second. The
+                    ' is cut from the first picture and drawn at (0, 144) over the second. The
                     ' strip loses 48 rows each step.
                     t1PaX = T2 / 10
                     T = t1PaX * i
@@ -200,14 +199,16 @@ Partial Public Class frmMakeGIF2
                         rB.DrawImage(imgOriginal, rectDestination1, rectSource1, GraphicsUnit.Pixel)
                     Else
 
-                        Dim rectSource1 As New Rectangle(T, 0, T1, t1PaY)
+                        Dim rectSource1 As New Rectangle(0, T, T1, t1PaY)
                         Dim rectDestination1 As New Rectangle(0, 0, rectSource1.Width, rectSource1.Height)
                         rB.DrawImage(imgOriginal, rectDestination1, rectSource1, GraphicsUnit.Pixel)
                     End If
 
-                    Dim pointA As New System.Drawing.PointF(T, 0)
+                    Dim pointA As New System.Drawing.PointF(0, T)
 
                     g.DrawImage(imageTemp, pointA)
+                    A.Dispose()
+                    rB.Dispose()
 
 
                 End If
@@ -227,6 +228,7 @@ Partial Public Class frmMakeGIF2
                     ' The white 2-pixel frame uses the size of the image Magnify returned, drawn
                     ' at the same point.
                     g.DrawRectangle(Mypen, S, T, Img2X.Width, Img2X.Height)
+                    Mypen.Dispose()
                 End If
 
                 If CkLogo.Checked = True Then
@@ -385,6 +387,8 @@ Partial Public Class frmMakeGIF2
                 imgShow(stImgNo) = imgTemp
                 ShiftX(stImgNo) = 0
                 ShiftY(stImgNo) = 0
+                g.Dispose()
+                stFont.Dispose()
             Next i
 
         Next j
@@ -507,16 +511,15 @@ Partial Public Class frmMakeGIF2
 
                 End If
 
+                ' Each picture keeps its stream, a copy in memory, as in ScrollUD2.
                 Dim imgOriginal As Bitmap
-                Dim streamOriginal2 As System.IO.FileStream = _
-                        New System.IO.FileStream(DirSlide & BData, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+                Dim streamOriginal2 As System.IO.MemoryStream = _
+                        New System.IO.MemoryStream(System.IO.File.ReadAllBytes(DirSlide & BData))
                 imgOriginal = Bitmap.FromStream(streamOriginal2)
-                streamOriginal2.Close()
 
-                Dim streamTemp As System.IO.FileStream = _
-                    New System.IO.FileStream(DirSlide & BData2x, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+                Dim streamTemp As System.IO.MemoryStream = _
+                    New System.IO.MemoryStream(System.IO.File.ReadAllBytes(DirSlide & BData2x))
                 imgPaste = Image.FromStream(streamTemp)
-                streamTemp.Close()
 
 
                 ' With a width of 640 and i = 3, S1 = 192 and S = 224, so columns 224 to 415 of
@@ -531,6 +534,7 @@ Partial Public Class frmMakeGIF2
                 Dim rectSource1 As New Rectangle(S, 0, S1, imgPaste.Height)
                 Dim rectDestination1 As New Rectangle(0, 0, rectSource1.Width, rectSource1.Height)
                 rG2x.DrawImage(imgPaste, rectDestination1, rectSource1, GraphicsUnit.Pixel)
+                rG2x.Dispose()
 
                 S5 = S
                 T5 = 0
@@ -563,6 +567,7 @@ Partial Public Class frmMakeGIF2
                     Dim Mypen As Pen
                     Mypen = New Pen(Color.White, 2)
                     g.DrawRectangle(Mypen, U1, U2, Img2X.Width, Img2X.Height)
+                    Mypen.Dispose()
                 End If
 
                 If CkLogo.Checked = True Then
@@ -583,7 +588,7 @@ Partial Public Class frmMakeGIF2
 
                 myBrush = New SolidBrush(frmMain.txGifFont.ForeColor)
 
-                myBrushB = New SolidBrush(frmMain.txGifFont.BackColor)
+                myBrushB = New SolidBrush(txGifFont10.BackColor)
 
                 Select Case stShadowD21
                     Case 0
@@ -698,6 +703,7 @@ Partial Public Class frmMakeGIF2
                     Dim rectSourceT As New Rectangle(S5, 0, TmpW, TmpH)
                     Dim rectDestinationT As New Rectangle(0, 0, rectSourceT.Width, rectSourceT.Height)
                     gT.DrawImage(imgOriginal, rectDestinationT, rectSourceT, GraphicsUnit.Pixel)
+                    gT.Dispose()
                 End If
 
                 If stImgTime = 1 Then
@@ -720,6 +726,8 @@ Partial Public Class frmMakeGIF2
 
                 ' imgShow keeps the whole frame even when the saved file holds only the strip.
                 imgShow(stImgNo) = imgOriginal
+                g.Dispose()
+                stFont.Dispose()
 
             Next i
         Next j

@@ -150,11 +150,12 @@ Partial Public Class frmMakeGIF2
 
                 Dim Pen As New Pen(System.Drawing.Color.White, 2)
                 g.DrawRectangle(Pen, NowGif6x, NowGif6Y, RxWidth, NowHeight)
+                Pen.Dispose()
             End If
 
-            ' Frame 0 is saved uncropped, so its shift is zero. The other frames record the crop
-            ' origin.
-            If I = 0 Then
+            ' Frame 0, and every frame when no photo is drawn, is saved uncropped, so its shift is
+            ' zero. The other frames record the crop origin.
+            If I = 0 Or Not CkRX.Checked Then
                 ShiftX(I) = 0
                 ShiftY(I) = 0
             Else
@@ -266,7 +267,8 @@ Partial Public Class frmMakeGIF2
 
             imgShow(I + 1) = GIFImg
 
-            If I > 0 Then
+            ' Only a frame with a photo is cropped to it.
+            If I > 0 And CkRX.Checked Then
                 CutHeight = NowHeight
                 ' The crop is symmetric about the centre and as tall as this frame's photo. For
                 ' example, 1920 - 2 × 600 = 720.
@@ -278,12 +280,14 @@ Partial Public Class frmMakeGIF2
 
                 Dim destrect As Rectangle = New Rectangle(0, 0, rect.Width, rect.Height)
                 Y.DrawImage(GIFImg, destrect, rect, GraphicsUnit.Pixel)
+                Y.Dispose()
 
                 picGif.Image = GIFImg
                 ' Str puts a leading space before positive numbers, and Trim removes it, giving
                 ' AnimeData2.jpg to AnimeData7.jpg.
                 SaveName = DirGifData + "AnimeData" + Trim(Str(I + 1)) + ".jpg"
                 X.Save(SaveName, ImageFormat.Jpeg)
+                X.Dispose()
                 picGif.Refresh()
             Else
                 picGif.Image = GIFImg
@@ -294,6 +298,7 @@ Partial Public Class frmMakeGIF2
 
             imgTime(I + 1) = 1
             picGif.Refresh()
+            g.Dispose()
             ' After the loop this equals the number of frames saved, which is 7.
             MaxSlideCount = I + 1
         Next I

@@ -147,6 +147,7 @@ Partial Public Class frmMakeGIF2
 
                 Dim pn1 As New Pen(Color.White, 2)
                 obj.DrawRectangle(pn1, posX, posY, imgRX2x.Width, imgRX2x.Height)
+                pn1.Dispose()
 
             End If
 
@@ -291,7 +292,7 @@ Partial Public Class frmMakeGIF2
                 Call obj.DrawString(CQ_DataM, wf, myBrush, point)
 
                 ' Frame 1 is saved whole. Later frames are cropped from the top-left corner to the
-                ' text area plus one character width.
+                ' text's right end plus one character width.
                 If ii > 1 Then
 
                     Dim ih As Integer, iw As Integer
@@ -305,7 +306,7 @@ Partial Public Class frmMakeGIF2
                             If ih > GIFImg.Height Then
                                 ih = GIFImg.Height
                             End If
-                            iw = NowWidth + wx
+                            iw = ix + NowWidth + wx
                             If iw > GIFImg.Width Then
                                 iw = GIFImg.Width
                             End If
@@ -313,7 +314,7 @@ Partial Public Class frmMakeGIF2
                         Case Else '実際に書かれたフォントの高さが100%上限
 
                             ih = iy + NowHeight
-                            iw = NowWidth + wx
+                            iw = ix + NowWidth + wx
                             If iw > GIFImg.Width Then
                                 iw = GIFImg.Width
                             End If
@@ -326,12 +327,14 @@ Partial Public Class frmMakeGIF2
                     Dim getRect2 As New Rectangle(0, 0, iw, ih)  'コピー元
                     Dim copyRect2 As New Rectangle(0, 0, getRect2.Width, getRect2.Height)
                     g2.DrawImage(GIFImg, copyRect2, getRect2, GraphicsUnit.Pixel)
+                    g2.Dispose()
 
                     picGif.Image = GIFImg '描画
                     ' Str puts a leading space before positive numbers and Trim removes it, giving
                     ' AnimeData1.jpg up to AnimeDataN.jpg.
                     wstr = DirGifData + "AnimeData" + Trim(Str(ii)) + ".jpg"
                     NewImg2.Save(wstr, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    NewImg2.Dispose()
                     picGif.Refresh()
 
                 Else
@@ -353,6 +356,7 @@ Partial Public Class frmMakeGIF2
                 ShiftY(ii) = 0
 
             Next ii
+            obj.Dispose()
 
         End If
 
