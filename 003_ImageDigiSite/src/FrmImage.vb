@@ -57,7 +57,8 @@ Public Class FrmImage
                 ' 300 + 38 = 338.
                 H = OH * Me.Width + 38
                 If H > SH Then
-                    ' Only the width is cut: with SH 1080 and OH 2, W = 540.
+                    ' The width is cut here, and the height to the screen below: with SH 1080 and
+                    ' OH 2, W = 540.
                     W = SH * 1 / OH
                 End If
 
@@ -162,6 +163,7 @@ Public Class FrmImage
                 End If
 
         End Select
+        If H > SH Then H = SH
         Me.Height = H
         Me.Width = W
         Cursor.Position = New Point(Me.Left + Me.Width / 2, Me.Top + Me.Height / 2)

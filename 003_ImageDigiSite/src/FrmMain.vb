@@ -91,9 +91,9 @@ Public Class FrmMain
     Private Sub ShowDigiSite(ByVal N As Integer, ByVal No As Integer)
         Dim FileName As String = NewNumber(N)
         Try
-            Dim client As WebClient = New WebClient
-            client.DownloadFile(HisDigiSite(No), FileName)
-            client.Dispose()
+            Using client As WebClient = New WebClient
+                client.DownloadFile(HisDigiSite(No), FileName)
+            End Using
         Catch ex As Exception
             Exit Sub
         End Try

@@ -14,11 +14,11 @@ Public Class FrmUpdate
 
 
         Try
-            Dim client As WebClient = New WebClient
-            client.Encoding = Encoding.Default
-            Dim data As Byte() = client.DownloadData((dDigiSiteUpdate))
-            File.WriteAllBytes((NewDigiSiteUpdate), data)
-            client.Dispose()
+            Using client As WebClient = New WebClient
+                client.Encoding = Encoding.Default
+                Dim data As Byte() = client.DownloadData((dDigiSiteUpdate))
+                File.WriteAllBytes((NewDigiSiteUpdate), data)
+            End Using
         Catch ex As Exception
             ' A failed download is ignored, and any file already at NewDigiSiteUpdate is read
             ' instead.
@@ -33,6 +33,8 @@ Public Class FrmUpdate
         Dim max As Integer
 
         max = 1
+        ' A list with no row, or none at all, leaves no update from an earlier opening.
+        UpdateMax = 0
 
         If System.IO.File.Exists(NewDigiSiteUpdate) = True Then
             sr = New StreamReader(NewDigiSiteUpdate, Encoding.Default)

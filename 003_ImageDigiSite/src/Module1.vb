@@ -220,7 +220,8 @@ Module Module1
         End Select
 
 
-        If line.Contains("GIF89") = True Then
+        ' A file already at its target is left where it is: deleting the target would delete it.
+        If line.Contains("GIF89") = True And SaveFile <> a Then
 
             If System.IO.File.Exists(SaveFile) Then
                 Kill(SaveFile)
@@ -230,7 +231,8 @@ Module Module1
 
             ret = SaveFile
         Else
-            ' Input without the marker is returned unchanged and not copied.
+            ' Input without the marker, or already at its target, is returned unchanged and not
+            ' copied.
             ret = a
         End If
 
@@ -238,10 +240,10 @@ Module Module1
     End Function
 
     Public Function CreateImage(ByVal filename As String) As Image
-        Dim fs As New System.IO.FileStream( _
-            filename, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+        ' The image reads from its stream while it lives, so the stream is a copy of the file in
+        ' memory that stays with it, and the file itself is not held open.
+        Dim fs As New System.IO.MemoryStream(System.IO.File.ReadAllBytes(filename))
         Dim img As Image = Image.FromStream(fs)
-        fs.Close()
         Return img
     End Function
 

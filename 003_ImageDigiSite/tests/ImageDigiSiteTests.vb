@@ -157,6 +157,12 @@ Public Class ImageDigiSiteTests
         Assert.False(File.Exists(Path.Combine(Folder, "Temp", "DigiGIF2.gif")))
         Assert.Equal(New Size(64, 48), main.PicDigi2.Image.Size)
         Assert.Null(main.PicDigi3.Image)
+
+        ' A GIF89 file already at its target, outside the four slots, stays where it is.
+        Dim own As String = Path.Combine(Folder, "Temp", "own.gif")
+        File.WriteAllBytes(own, gif)
+        Assert.Equal(own, ChangeToGif(own, 0))
+        Assert.True(File.Exists(own))
     End Sub
 
     <Fact>
