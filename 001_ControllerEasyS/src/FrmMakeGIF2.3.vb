@@ -205,8 +205,7 @@ Partial Public Class frmMakeGIF2
             myBrush = New SolidBrush(txGifFont10.ForeColor)
             myBrushB = New SolidBrush(txGifFont10.BackColor)
 
-            ' Each frame's font size grows linearly. For example, a size of 64 gives 4, 8, … 64, and
-            ' a size of 8 gives 0.5, 1, … 8.
+            ' Each frame's font size grows linearly. For example, a size of 64 gives 4, 8, … 64.
             DotPitch = Val(cmbFSize.Text) / stCut
 
             For i1 = 1 To stCut

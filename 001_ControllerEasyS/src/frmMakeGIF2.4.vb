@@ -378,8 +378,7 @@ Partial Public Class frmMakeGIF2
         '-------------------------------位移
         Dim sImage3 As MemoryStream = New MemoryStream(File.ReadAllBytes(DirSlide + fbFile))
         ' imgShift is loaded once and only feeds the coarse base. The base is rebuilt on every
-        ' frame, so drawing from earlier frames does not carry over. Its stream, a copy in memory,
-        ' stays with it, as the image reads from it while it lives.
+        ' frame, so drawing from earlier frames does not carry over.
         imgShift = Image.FromStream(sImage3)
         '---------------
         pbWidth1 = PicRX.Width
@@ -574,7 +573,7 @@ Partial Public Class frmMakeGIF2
             myGraphics.Dispose()
             f.Dispose()
             ' The preview list is filled from the saved JPEG read back, so it shows each frame as
-            ' stored. The read-back image keeps its stream, a copy in memory, for its lifetime.
+            ' stored.
             Dim sImage As MemoryStream = New MemoryStream(File.ReadAllBytes(ImgFile))
             imgCK = Image.FromStream(sImage)
             imgShow(i) = imgCK

@@ -154,8 +154,8 @@ Partial Public Class frmMakeGIF2
 
 
                 ' Both pictures are read from file again for every frame, because the previous
-                ' frame's bitmap was drawn on and is kept in imgShow. Each keeps its stream, a copy
-                ' in memory, as an image reads from its stream while it lives.
+                ' frame's bitmap was drawn on and is kept in imgShow.
+                ' Each keeps its stream, a copy in memory, as an image reads from it while it lives.
                 Dim streamOriginal As System.IO.MemoryStream = _
                     New System.IO.MemoryStream(System.IO.File.ReadAllBytes(DirSlide & BData))
                 Dim imgOriginal As Bitmap
