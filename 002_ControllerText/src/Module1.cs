@@ -1,10 +1,6 @@
-using Microsoft.VisualBasic;
-using System.Data;
 using System.IO;
-using System.Runtime.CompilerServices;
 using System.Security.Cryptography;
 using System.Text;
-using System.Windows.Forms;
 
 namespace Controller_Text
 {
@@ -78,10 +74,10 @@ namespace Controller_Text
         {
 
             //Encodingを決める
-            var pwdTokey = Encoding.UTF8;
+            var encoding = Encoding.UTF8;
 
             //saltを決める
-            var salt = pwdTokey.GetBytes("saltは必ず8バイト以上");
+            var salt = encoding.GetBytes("saltは必ず8バイト以上");
 
             //パスワードとソルトからRfc2898DeriveBytesを作成する
             var deriveBytes = new Rfc2898DeriveBytes(password, salt);

@@ -58,7 +58,7 @@ namespace Controller_Text
             // 
             // TextBox1
             // 
-            TextBox1.Font = new Font("Arial", 9.0F, FontStyle.Bold, GraphicsUnit.Point, Conversions.ToByte(0));
+            TextBox1.Font = new Font("Arial", 9.0F, FontStyle.Bold, GraphicsUnit.Point, 0);
             TextBox1.Location = new Point(4, 5);
             TextBox1.Margin = new Padding(3, 4, 3, 4);
             TextBox1.Name = "TextBox1";

@@ -1,12 +1,8 @@
 using Microsoft.VisualBasic;
-using Microsoft.VisualBasic.CompilerServices;
 using System;
 using System.IO;
 using System.Net;
-using System.Runtime.CompilerServices;
 using System.Text;
-using System.Windows.Forms;
-using Controller_Text.My;
 
 namespace Controller_Text
 {
@@ -48,11 +44,9 @@ namespace Controller_Text
             var files = Directory.GetFiles(Module1.myTdata);
             foreach (string file in files)
             {
-                string x1;
                 Module1.TextNo = Module1.TextNo + 1;
-                x1 = file;
-                Module1.TextName[Module1.TextNo] = x1;
-                TextBox2.Text = TextBox2.Text + x1 + "\r\n";
+                Module1.TextName[Module1.TextNo] = file;
+                TextBox2.Text = TextBox2.Text + file + "\r\n";
             }
         }
 
@@ -74,36 +68,31 @@ namespace Controller_Text
                 Module1.Text_Check = 1;
                 if (File.Exists(Module1.TextName[Module1.Now_Text_No]))
                 {
-                    string systemIO;
+                    string jobLine;
                     var r = new StreamReader(Module1.TextName[Module1.Now_Text_No], Encoding.Default); // Controller なのか Hybrid なのか
-                    systemIO = r.ReadLine();
+                    jobLine = r.ReadLine();
                     r.Close();
 
                     string[] b;
-                    string text, hhh, fileName, hisCall, snr;
-                    double myDouble;
-                    int r15;
+                    string url, imageName;
+                    int jobType;
                     string s;
-                    b = systemIO.Split(',');
-                    myDouble = Math.Round(Conversion.Val(b[0]));
-                    fileName = b[1];
-                    hisCall = b[2];
-                    Module1.stFileName = fileName;
-                    Module1.stHisCall = hisCall;
-                    snr = b[3];
-                    text = b[4];
+                    b = jobLine.Split(',');
+                    Module1.stFileName = b[1];
+                    Module1.stHisCall = b[2];
+                    url = b[4];
 
-                    r15 = checked((int)myDouble);
-                    hhh = b[5];
+                    jobType = checked((int)Math.Round(Conversion.Val(b[0])));
+                    imageName = b[5];
                     s = "";
-                    switch (r15)
+                    switch (jobType)
                     {
                         case 15:
                             {
-                                s = Module1.TextFolder + hhh.Replace(".jpg", ".txt");
+                                s = Module1.TextFolder + imageName.Replace(".jpg", ".txt");
                                 if (IsInsideFolder(Module1.TextFolder, s))
                                 {
-                                    DownLoadText(text, s, r15);
+                                    DownLoadText(url, s, jobType);
                                 }
                                 else if (File.Exists(Module1.TextName[Module1.Now_Text_No]))
                                 {
@@ -114,10 +103,10 @@ namespace Controller_Text
 
                         case 16:
                             {
-                                s = Module1.TextFolder + hhh.Replace(".jpg", ".txt");
+                                s = Module1.TextFolder + imageName.Replace(".jpg", ".txt");
                                 if (IsInsideFolder(Module1.TextFolder, s))
                                 {
-                                    DownLoadText(text, s, r15);
+                                    DownLoadText(url, s, jobType);
                                 }
                                 else if (File.Exists(Module1.TextName[Module1.Now_Text_No]))
                                 {
@@ -158,30 +147,28 @@ namespace Controller_Text
         }
 
         //********** ***** テキストファイルのダウンロード
-        [MethodImpl(MethodImplOptions.NoInlining | MethodImplOptions.NoOptimization)]
-        private void DownLoadText(string h, string f, int c)
+        private void DownLoadText(string url, string fileName, int jobType)
         {
             var myWC = new WebClient();
-            object errMsg = "";
+            string errMsg = "";
 
-            switch (c)
+            switch (jobType)
             {
                 case 15:
                     {
                         //***** ダウンロード
                         try
                         {
-                            myWC.DownloadFile(h, f);
+                            myWC.DownloadFile(url, fileName);
                             myWC.Dispose();
                         }
                         catch (Exception ex)
                         {
                             errMsg = ex.Message;
-                            Information.Err().Clear();
                         }
 
                         //***** Log
-                        if (Operators.ConditionalCompareObjectEqual(errMsg, "", false))
+                        if (errMsg == "")
                         {
                             var s = new StreamWriter(Module1.Transient + @"RecText.txt", false, Encoding.Default);
                             s.WriteLine("Server Text");
@@ -197,20 +184,19 @@ namespace Controller_Text
                         //***** ダウンロード パスコード
                         try
                         {
-                            myWC.DownloadFile(h, Module1.MyTemp + @"textDat");
+                            myWC.DownloadFile(url, Module1.MyTemp + @"textDat");
                             myWC.Dispose();
-                            Module1.DecryptFile(Module1.MyTemp + @"textDat", f, Module1.PassX);
+                            Module1.DecryptFile(Module1.MyTemp + @"textDat", fileName, Module1.PassX);
                         }
                         catch (Exception ex)
                         {
                             errMsg = ex.Message;
-                            Information.Err().Clear();
                         }
 
                         //***** Log
-                        if (Operators.ConditionalCompareObjectEqual(errMsg, "", false))
+                        if (errMsg == "")
                         {
-                            Module1.DecryptFile(Module1.MyTemp + @"textDat", f, Module1.PassX);
+                            Module1.DecryptFile(Module1.MyTemp + @"textDat", fileName, Module1.PassX);
                             var s = new StreamWriter(Module1.Transient + @"RecText.txt", false, Encoding.Default);
                             s.WriteLine("Htbrid Text");
                             s.WriteLine(Module1.stFileName);

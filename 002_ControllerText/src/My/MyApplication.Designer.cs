@@ -34,7 +34,7 @@ namespace Controller_Text.My
         [DebuggerStepThrough()]
         protected override void OnCreateMainForm()
         {
-            MainForm = (System.Windows.Forms.Form)MyProject.Forms.frmText;
+            MainForm = MyProject.Forms.frmText;
         }
     }
 }
