@@ -31,13 +31,9 @@ Public Class FrmImage
             reader.Close()
         End If
 
-        Dim xx As Integer
-        Dim yy As Integer
-        xx = Cursor.Position.X
-        yy = Cursor.Position.Y
         ' Saved before the cursor is moved to the window centre, so FormClosing can put it back.
-        old_x = xx
-        old_y = yy
+        old_x = Cursor.Position.X
+        old_y = Cursor.Position.Y
 
 
         ' If stImage is outside 0 to 10, no case runs and W and H stay 0; an error from a missing
@@ -59,7 +55,7 @@ Public Class FrmImage
                 If H > SH Then
                     ' The width is cut here, and the height to the screen below: with SH 1080 and
                     ' OH 2, W = 540.
-                    W = SH * 1 / OH
+                    W = SH / OH
                 End If
 
             Case 1
@@ -69,7 +65,7 @@ Public Class FrmImage
                 OH = DigiImg1.Height / DigiImg1.Width
                 H = OH * Me.Width + 38
                 If H > SH Then
-                    W = SH * 1 / OH
+                    W = SH / OH
                 End If
 
             Case 2
@@ -79,7 +75,7 @@ Public Class FrmImage
                 OH = DigiImg2.Height / DigiImg2.Width
                 H = OH * Me.Width + 38
                 If H > SH Then
-                    W = SH * 1 / OH
+                    W = SH / OH
                 End If
 
             Case 3
@@ -89,7 +85,7 @@ Public Class FrmImage
                 OH = DigiImg3.Height / DigiImg3.Width
                 H = OH * Me.Width + 38
                 If H > SH Then
-                    W = SH * 1 / OH
+                    W = SH / OH
                 End If
 
             Case 4
@@ -99,7 +95,7 @@ Public Class FrmImage
                 OH = DigiImg4.Height / DigiImg4.Width
                 H = OH * Me.Width + 38
                 If H > SH Then
-                    W = SH * 1 / OH
+                    W = SH / OH
                 End If
 
             Case 5
@@ -109,7 +105,7 @@ Public Class FrmImage
                 OH = DigiImg5.Height / DigiImg5.Width
                 H = OH * Me.Width + 38
                 If H > SH Then
-                    W = SH * 1 / OH
+                    W = SH / OH
                 End If
 
             Case 6
@@ -119,7 +115,7 @@ Public Class FrmImage
                 OH = DigiImg6.Height / DigiImg6.Width
                 H = OH * Me.Width + 38
                 If H > SH Then
-                    W = SH * 1 / OH
+                    W = SH / OH
                 End If
 
             Case 7
@@ -129,7 +125,7 @@ Public Class FrmImage
                 OH = DigiImg7.Height / DigiImg7.Width
                 H = OH * Me.Width + 38
                 If H > SH Then
-                    W = SH * 1 / OH
+                    W = SH / OH
                 End If
 
             Case 8
@@ -139,7 +135,7 @@ Public Class FrmImage
                 OH = DigiImg8.Height / DigiImg8.Width
                 H = OH * Me.Width + 38
                 If H > SH Then
-                    W = SH * 1 / OH
+                    W = SH / OH
                 End If
 
             Case 9
@@ -149,7 +145,7 @@ Public Class FrmImage
                 OH = DigiImg9.Height / DigiImg9.Width
                 H = OH * Me.Width + 38
                 If H > SH Then
-                    W = SH * 1 / OH
+                    W = SH / OH
                 End If
 
             Case 10
@@ -159,7 +155,7 @@ Public Class FrmImage
                 OH = DigiImg10.Height / DigiImg10.Width
                 H = OH * Me.Width + 38
                 If H > SH Then
-                    W = SH * 1 / OH
+                    W = SH / OH
                 End If
 
         End Select
@@ -197,7 +193,7 @@ Public Class FrmImage
         Cursor.Position = New Point(old_x, old_y)
     End Sub
 
-    Private Sub Frmimage_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseWheel
+    Private Sub FrmImage_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseWheel
         On Error Resume Next
 
         Dim OH As Single

@@ -16,8 +16,8 @@ Public Class FrmUpdate
         Try
             Using client As WebClient = New WebClient
                 client.Encoding = Encoding.Default
-                Dim data As Byte() = client.DownloadData((dDigiSiteUpdate))
-                File.WriteAllBytes((NewDigiSiteUpdate), data)
+                Dim data As Byte() = client.DownloadData(dDigiSiteUpdate)
+                File.WriteAllBytes(NewDigiSiteUpdate, data)
             End Using
         Catch ex As Exception
             ' A failed download is ignored, and any file already at NewDigiSiteUpdate is read
@@ -27,7 +27,6 @@ Public Class FrmUpdate
 
         Dim sr As StreamReader
         Dim Temp As String
-        Dim Temp2 As String
         Dim Value() As String
 
         Dim max As Integer
@@ -46,8 +45,7 @@ Public Class FrmUpdate
             ' Stops at the smallest array bound so no update row is written past the end of any of
             ' the six arrays.
             Do Until Temp Is Nothing OrElse max > capacity
-                Temp2 = Temp
-                Value = Temp2.Split(",")
+                Value = Temp.Split(",")
 
                 ' Lines with fewer than four fields are skipped and do not use up an index.
                 If Value.Length >= 4 Then
@@ -191,7 +189,7 @@ Public Class FrmUpdate
 
         ' Overwrites the local list. Values must not contain commas, or they split into extra
         ' fields when read back.
-        Dim sw As New StreamWriter((NewDigiSite), False, Encoding.Default)
+        Dim sw As New StreamWriter(NewDigiSite, False, Encoding.Default)
 
         Max = 1
         Do Until Max > DigiSiteMax

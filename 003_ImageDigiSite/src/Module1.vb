@@ -243,8 +243,7 @@ Module Module1
         ' The image reads from its stream while it lives, so the stream is a copy of the file in
         ' memory that stays with it, and the file itself is not held open.
         Dim fs As New System.IO.MemoryStream(System.IO.File.ReadAllBytes(filename))
-        Dim img As Image = Image.FromStream(fs)
-        Return img
+        Return Image.FromStream(fs)
     End Function
 
 
