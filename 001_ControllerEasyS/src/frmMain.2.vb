@@ -232,10 +232,6 @@ Partial Public Class frmMain
                     End If
                 End If
 
-                If i = 38 Then
-                    Val(s)
-                End If
-
                 If i = 39 Then
                     Module1.Logo1X = Val(s)
                 End If
@@ -1289,16 +1285,14 @@ Partial Public Class frmMain
         ' unknown name leaves the colour as it is. The same lookup repeats below.
         For i = 1 To 141
             If CallFColor = Color_Kind(i) Then
-                Dim myColors As Color() = Color_Code
-                txQSLCall.ForeColor = myColors(i)
+                txQSLCall.ForeColor = Color_Code(i)
                 Exit For
             End If
         Next
 
         For i = 1 To 141
             If CallBColor = Color_Kind(i) Then
-                Dim myColors As Color() = Color_Code
-                txQSLCall.BackColor = myColors(i)
+                txQSLCall.BackColor = Color_Code(i)
                 Exit For
             End If
         Next
@@ -1307,16 +1301,14 @@ Partial Public Class frmMain
 
         For i = 1 To 141
             If CountryFColor = Color_Kind(i) Then
-                Dim myColors As Color() = Color_Code
-                txQSLCountry.ForeColor = myColors(i)
+                txQSLCountry.ForeColor = Color_Code(i)
                 Exit For
             End If
         Next
 
         For i = 1 To 141
             If CountryBColor = Color_Kind(i) Then
-                Dim myColors As Color() = Color_Code
-                txQSLCountry.BackColor = myColors(i)
+                txQSLCountry.BackColor = Color_Code(i)
                 Exit For
             End If
         Next
@@ -1325,16 +1317,14 @@ Partial Public Class frmMain
 
         For i = 1 To 141
             If RemarkFColor = Color_Kind(i) Then
-                Dim myColors As Color() = Color_Code
-                txQSLRemark.ForeColor = myColors(i)
+                txQSLRemark.ForeColor = Color_Code(i)
                 Exit For
             End If
         Next
 
         For i = 1 To 141
             If RemarkBColor = Color_Kind(i) Then
-                Dim myColors As Color() = Color_Code
-                txQSLRemark.BackColor = myColors(i)
+                txQSLRemark.BackColor = Color_Code(i)
                 Exit For
             End If
         Next
@@ -1417,34 +1407,34 @@ Partial Public Class frmMain
             If File.Exists(MyPathImg & "wall" + Trim(Str(i)) & ".jpg") = True Then
 
                 Select Case i
-                    Case "1"
+                    Case 1
                         LoadWallImage(MyPathImg & "wall1.jpg")
                         picWall1.Image = WallImageX
-                    Case "2"
+                    Case 2
                         LoadWallImage(MyPathImg & "wall2.jpg")
                         picWall2.Image = WallImageX
-                    Case "3"
+                    Case 3
                         LoadWallImage(MyPathImg & "wall3.jpg")
                         picWall3.Image = WallImageX
-                    Case "4"
+                    Case 4
                         LoadWallImage(MyPathImg & "wall4.jpg")
                         picWall4.Image = WallImageX
-                    Case "5"
+                    Case 5
                         LoadWallImage(MyPathImg & "wall5.jpg")
                         picWall5.Image = WallImageX
-                    Case "6"
+                    Case 6
                         LoadWallImage(MyPathImg & "wall6.jpg")
                         picWall6.Image = WallImageX
-                    Case "7"
+                    Case 7
                         LoadWallImage(MyPathImg & "wall7.jpg")
                         picWall7.Image = WallImageX
-                    Case "8"
+                    Case 8
                         LoadWallImage(MyPathImg & "wall8.jpg")
                         picWall8.Image = WallImageX
-                    Case "9"
+                    Case 9
                         LoadWallImage(MyPathImg & "wall9.jpg")
                         picWall9.Image = WallImageX
-                    Case "10"
+                    Case 10
                         LoadWallImage(MyPathImg & "wall10.jpg")
                         picWall10.Image = WallImageX
                 End Select

@@ -7,8 +7,6 @@ Public Class FrmUserRXFolder
         Me.Left = frmMain.Left
         Me.Top = frmMain.Top
 
-        Dim FilePath As String = DirConfig & "Notify.cfg"
-
         Call LoadNotifyFolder()
         
     End Sub
