@@ -19,25 +19,25 @@ Partial Public Class frmMakeGIF2
         Dim bb As Integer
         Dim myFile As String 'ANIFileName
         Dim SaveFile As String
-        Dim mArea3 As String '文字色
-        Dim mArea4 As String '縁取色
+        Dim strFGName As String '文字色
+        Dim strBGName As String '縁取色
         Dim MsgN As String
         Dim NewGifImg As Image
-        Dim shadow2 As Integer
-        Dim bnp1 As Integer
+        Dim ShadowRound As Integer
+        Dim PicLogoWidth As Integer
         Dim moji As Font
         Dim gr1 As Graphics
         Dim i1 As Integer = 0
         Dim i2 As Integer
         Dim i3 As Integer
-        Dim Gif1X As Integer
-        Dim Gif1Y As Integer
+        Dim PicGifWidth As Integer
+        Dim PicGifImageWidth As Integer
         Dim GraphPos1 As PointF
         Dim ShiftL(40) As Integer
         Dim ShiftT(40) As Integer
         Dim Shift As Integer
-        Dim nnn As Integer
-        Dim llx As Integer
+        Dim PicRXWidth As Integer
+        Dim PicRXImageWidth As Integer
 
         Dim FmHeight(stCut) As Single
         Dim KX(30) As Integer
@@ -46,14 +46,14 @@ Partial Public Class frmMakeGIF2
         Dim DotPitch As Double
         Dim DXY2 As Double
         Dim DX2 As Double
-        Dim bn0 As Integer
+        Dim PicLogoImageWidth As Integer
         Dim nn2 As Integer
         Dim nn3 As Integer
         Dim nn4 As Integer
         Dim w3 As Integer
         Dim Ftmp As Integer
-        Dim DepthMax As Integer
-        Dim Id0 As String
+        Dim ShadowDepth As Integer
+        Dim ShadowColor As String
         Dim Gif6X2 As Integer
         Dim Gif6Y2 As Integer
         Dim Gif7X2 As Integer
@@ -71,14 +71,14 @@ Partial Public Class frmMakeGIF2
         ' so a non-numeric combo value leaves its variable unchanged instead of stopping the run.
         On Error Resume Next
 
-        shadow2 = cmbShadow.Text
-        DepthMax = cmbDepth.Text
+        ShadowRound = cmbShadow.Text
+        ShadowDepth = cmbDepth.Text
 
-        ' Id0 becomes the position of the shadow colour name in Color_Kind and is later used to
-        ' index sR, sG and sB.
+        ' ShadowColor becomes the position of the shadow colour name in Color_Kind and is later
+        ' used to index sR, sG and sB.
         For bb = 1 To 141
             If cmbSColor.Text = Color_Kind(bb) Then
-                Id0 = bb
+                ShadowColor = bb
                 Exit For
             End If
         Next
@@ -91,8 +91,8 @@ Partial Public Class frmMakeGIF2
             myFile = "AnimeG02.jpg"
         End If
 
-        mArea3 = cmbFColor.Text
-        mArea4 = cmbBColor.Text
+        strFGName = cmbFColor.Text
+        strBGName = cmbBColor.Text
         MsgN = txMsg.Text
 
         ' MsgMacro does not return the converted text; it is read back from msgNew.
@@ -104,13 +104,13 @@ Partial Public Class frmMakeGIF2
 
 
         For bb = 1 To 141
-            If mArea3 = Color_Kind(bb) Then
+            If strFGName = Color_Kind(bb) Then
                 txGifFont10.ForeColor = Color_Code(bb)
                 Exit For
             End If
         Next
         For bb = 1 To 141
-            If mArea4 = Color_Kind(bb) Then
+            If strBGName = Color_Kind(bb) Then
                 txGifFont10.BackColor = Color_Code(bb)
                 Exit For
             End If
@@ -119,7 +119,7 @@ Partial Public Class frmMakeGIF2
         Ftmp = cmbFSize.Text
         ' This is the step by which the text top moves up per frame. For example, a size of 64
         ' gives 4, so frame 1 sits at Gif4Y + 60 and frame 16 at Gif4Y.
-        Dim FSSSS As Integer = Ftmp / stCut
+        Dim RiseStep As Integer = Ftmp / stCut
 
 
         If File.Exists(DirSlide & myFile) Then
@@ -128,7 +128,7 @@ Partial Public Class frmMakeGIF2
             ' that KX is in box coordinates, and KX is multiplied by it again when drawing.
             DXY2 = picGif.Image.Width / picGif.Width
 
-            Select Case shadow2
+            Select Case ShadowRound
                 Case 0, 1
 
                     '幅チェック
@@ -148,7 +148,7 @@ Partial Public Class frmMakeGIF2
                         newHeight(bb) = newHeight(bb) / DXY2
                         '文字初期表示位置
                         KX(bb) = Gif4x
-                        KY(bb) = Gif4Y + Ftmp - FSSSS * bb
+                        KY(bb) = Gif4Y + Ftmp - RiseStep * bb
                     Next
 
                 Case 3
@@ -170,7 +170,7 @@ Partial Public Class frmMakeGIF2
                         newWidth(bb) = newWidth(bb) / DXY2
                         '文字初期表示位置
                         KX(bb) = picGif.Width - Gif4x - newWidth(bb)
-                        KY(bb) = Gif4Y + Ftmp - FSSSS * bb
+                        KY(bb) = Gif4Y + Ftmp - RiseStep * bb
                     Next
 
                 Case 5
@@ -188,19 +188,19 @@ Partial Public Class frmMakeGIF2
                     For bb = 1 To stCut
                         newWidth(bb) = newWidth(bb) / DXY2
                         KX(bb) = (picGif.Width / 2) - (newWidth(bb) / 2)
-                        KY(bb) = Gif4Y + Ftmp - FSSSS * bb
+                        KY(bb) = Gif4Y + Ftmp - RiseStep * bb
                     Next
 
             End Select
 
-            nnn = PicRX.Width
-            llx = PicRX.Image.Width
+            PicRXWidth = PicRX.Width
+            PicRXImageWidth = PicRX.Image.Width
 
-            Gif1X = picGif.Width
-            Gif1Y = picGif.Image.Width
+            PicGifWidth = picGif.Width
+            PicGifImageWidth = picGif.Image.Width
 
-            bnp1 = PicLogo.Width
-            bn0 = PicLogo.Image.Width
+            PicLogoWidth = PicLogo.Width
+            PicLogoImageWidth = PicLogo.Image.Width
 
             myBrush = New SolidBrush(txGifFont10.ForeColor)
             myBrushB = New SolidBrush(txGifFont10.BackColor)
@@ -242,7 +242,7 @@ Partial Public Class frmMakeGIF2
                     ' The inset takes the same share of the background as it does on screen. For
                     ' example, a 100-px box holding a 400-px image over a 500-px box holding a
                     ' 1000-px background gives 0.5, so the inset is 200 px, a fifth of the width.
-                    DX2 = nnn / Gif1X * Gif1Y / llx
+                    DX2 = PicRXWidth / PicGifWidth * PicGifImageWidth / PicRXImageWidth
                     imgRX2 = Magnify(imgRX, DX2, Drawing2D.InterpolationMode.HighQualityBicubic)
                     gr1.DrawImage(imgRX2, GraphPos1)
 
@@ -258,7 +258,7 @@ Partial Public Class frmMakeGIF2
                     Gif7X2 = Gif7X * DXY2
                     Gif7Y2 = Gif7Y * DXY2
                     GraphPos1 = New PointF(Gif7X2, Gif7Y2)
-                    DX2 = bnp1 / Gif1X * Gif1Y / bn0
+                    DX2 = PicLogoWidth / PicGifWidth * PicGifImageWidth / PicLogoImageWidth
                     imgLogo2 = Magnify(imgLogo, DX2, Drawing2D.InterpolationMode.HighQualityBicubic)
                     gr1.DrawImage(imgLogo2, GraphPos1)
 
@@ -283,7 +283,7 @@ Partial Public Class frmMakeGIF2
                 End If
                 ' Shift is the number of shadow layers, 10 to 30, and must not exceed 40, the
                 ' upper bound of ShiftL and ShiftT.
-                Select Case DepthMax
+                Select Case ShadowDepth
                     Case 0
                         Shift = 10
                     Case 1
@@ -295,9 +295,9 @@ Partial Public Class frmMakeGIF2
                     Case 4
                         Shift = 30
                 End Select
-                If shadow2 > 0 Then
+                If ShadowRound > 0 Then
 
-                    Select Case shadow2
+                    Select Case ShadowRound
 
                         ' Offsets run from -Shift to -1, so the shadow extends up and to the left.
                         ' The later cases flip the sign of one or both axes, or keep X at 0.
@@ -343,17 +343,17 @@ Partial Public Class frmMakeGIF2
                     ' * (i2 - 1). With c = 0 and Shift = 10 this gives 0, 25.5 … 229.5. The
                     ' divisor in each case matches that case's Shift.
                     For i2 = 1 To Shift
-                        Select Case DepthMax
+                        Select Case ShadowDepth
                             Case 0
-                                myBrush2x(i2) = New SolidBrush(Color.FromArgb(255, (sR(Id0) + (255 - sR(Id0)) / 10 * (i2 - 1)), (sG(Id0) + (255 - sG(Id0)) / 10 * (i2 - 1)), (sB(Id0) + (255 - sB(Id0)) / 10 * (i2 - 1))))
+                                myBrush2x(i2) = New SolidBrush(Color.FromArgb(255, (sR(ShadowColor) + (255 - sR(ShadowColor)) / 10 * (i2 - 1)), (sG(ShadowColor) + (255 - sG(ShadowColor)) / 10 * (i2 - 1)), (sB(ShadowColor) + (255 - sB(ShadowColor)) / 10 * (i2 - 1))))
                             Case 1
-                                myBrush2x(i2) = New SolidBrush(Color.FromArgb(255, (sR(Id0) + (255 - sR(Id0)) / 15 * (i2 - 1)), (sG(Id0) + (255 - sG(Id0)) / 15 * (i2 - 1)), (sB(Id0) + (255 - sB(Id0)) / 15 * (i2 - 1))))
+                                myBrush2x(i2) = New SolidBrush(Color.FromArgb(255, (sR(ShadowColor) + (255 - sR(ShadowColor)) / 15 * (i2 - 1)), (sG(ShadowColor) + (255 - sG(ShadowColor)) / 15 * (i2 - 1)), (sB(ShadowColor) + (255 - sB(ShadowColor)) / 15 * (i2 - 1))))
                             Case 2
-                                myBrush2x(i2) = New SolidBrush(Color.FromArgb(255, (sR(Id0) + (255 - sR(Id0)) / 20 * (i2 - 1)), (sG(Id0) + (255 - sG(Id0)) / 20 * (i2 - 1)), (sB(Id0) + (255 - sB(Id0)) / 20 * (i2 - 1))))
+                                myBrush2x(i2) = New SolidBrush(Color.FromArgb(255, (sR(ShadowColor) + (255 - sR(ShadowColor)) / 20 * (i2 - 1)), (sG(ShadowColor) + (255 - sG(ShadowColor)) / 20 * (i2 - 1)), (sB(ShadowColor) + (255 - sB(ShadowColor)) / 20 * (i2 - 1))))
                             Case 3
-                                myBrush2x(i2) = New SolidBrush(Color.FromArgb(255, (sR(Id0) + (255 - sR(Id0)) / 25 * (i2 - 1)), (sG(Id0) + (255 - sG(Id0)) / 25 * (i2 - 1)), (sB(Id0) + (255 - sB(Id0)) / 25 * (i2 - 1))))
+                                myBrush2x(i2) = New SolidBrush(Color.FromArgb(255, (sR(ShadowColor) + (255 - sR(ShadowColor)) / 25 * (i2 - 1)), (sG(ShadowColor) + (255 - sG(ShadowColor)) / 25 * (i2 - 1)), (sB(ShadowColor) + (255 - sB(ShadowColor)) / 25 * (i2 - 1))))
                             Case 4
-                                myBrush2x(i2) = New SolidBrush(Color.FromArgb(255, (sR(Id0) + (255 - sR(Id0)) / 30 * (i2 - 1)), (sG(Id0) + (255 - sG(Id0)) / 30 * (i2 - 1)), (sB(Id0) + (255 - sB(Id0)) / 30 * (i2 - 1))))
+                                myBrush2x(i2) = New SolidBrush(Color.FromArgb(255, (sR(ShadowColor) + (255 - sR(ShadowColor)) / 30 * (i2 - 1)), (sG(ShadowColor) + (255 - sG(ShadowColor)) / 30 * (i2 - 1)), (sB(ShadowColor) + (255 - sB(ShadowColor)) / 30 * (i2 - 1))))
                         End Select
                     Next
 

@@ -17,8 +17,8 @@ Partial Public Class frmMakeGIF2
         Dim iHeight1 As Integer
         Dim ic As Integer
 
-        Dim stシャドー幅 As Integer
-        Dim stシャドー方向 As Integer
+        Dim ShadowRound As Integer
+        Dim ShadowDepth As Integer
 
 
         Dim stMsg As String
@@ -60,8 +60,8 @@ Partial Public Class frmMakeGIF2
 
         On Error Resume Next
 
-        stシャドー幅 = CInt(cmbShadow.Text)
-        stシャドー方向 = CInt(cmbDepth.Text)
+        ShadowRound = CInt(cmbShadow.Text)
+        ShadowDepth = CInt(cmbDepth.Text)
 
 
 
@@ -106,22 +106,18 @@ Partial Public Class frmMakeGIF2
         '----色設定-------
 
 
-        Dim MyColor1 As Color
-
         ' If no colour name matches, the text box keeps its previous colours, and the brushes take
         ' those.
         For i = 1 To 141
             If stF色 = Color_Kind(i) Then
-                MyColor1 = Color_Code(i)
-                txGifFont10.ForeColor = MyColor1
+                txGifFont10.ForeColor = Color_Code(i)
                 Exit For
             End If
         Next i
 
         For i = 1 To 141
             If stB色 = Color_Kind(i) Then
-                MyColor1 = Color_Code(i)
-                txGifFont10.BackColor = MyColor1
+                txGifFont10.BackColor = Color_Code(i)
                 Exit For
             End If
         Next i
@@ -164,22 +160,22 @@ Partial Public Class frmMakeGIF2
             myBrushB = New SolidBrush(txGifFont10.BackColor)
 
 
-            Dim Keisu1 As Integer
-            Dim Keisu2 As Integer
-            Dim Keisu3 As Integer
-            Dim Keisu4 As Integer
+            Dim PicRXWidth As Integer
+            Dim PicRXImageWidth As Integer
+            Dim PicGifWidth As Integer
+            Dim PicGifImageWidth As Integer
 
             ' These sizes are read once. Reloading the same background file keeps
             ' picGif.Image.Width the same.
-            Keisu1 = PicRX.Width
-            Keisu2 = PicRX.Image.Width
-            Keisu3 = picGif.Width
-            Keisu4 = picGif.Image.Width
+            PicRXWidth = PicRX.Width
+            PicRXImageWidth = PicRX.Image.Width
+            PicGifWidth = picGif.Width
+            PicGifImageWidth = picGif.Image.Width
 
-            Dim Keisu5 As Integer
-            Dim Keisu6 As Integer
-            Keisu5 = PicLogo.Width
-            Keisu6 = PicLogo.Image.Width
+            Dim PicLogoWidth As Integer
+            Dim PicLogoImageWidth As Integer
+            PicLogoWidth = PicLogo.Width
+            PicLogoImageWidth = PicLogo.Image.Width
 
             ' For "ABC" the frames are "A", "AB", "ABC", "AB", "A".
             For i = 1 To LenStR * 2 - 1
@@ -217,7 +213,7 @@ Partial Public Class frmMakeGIF2
                     ' The inset takes the same share of the frame as PicRX takes of picGif. For
                     ' example, 80/320 * 640/200 = 0.8, so a 200-pixel image becomes 160 pixels, a
                     ' quarter of 640.
-                    KHai2 = Keisu1 / Keisu3 * Keisu4 / Keisu2
+                    KHai2 = PicRXWidth / PicGifWidth * PicGifImageWidth / PicRXImageWidth
 
                     GIFIMG9 = Magnify(imgRX, KHai2, InterpolationMode.HighQualityBicubic)
 
@@ -237,7 +233,7 @@ Partial Public Class frmMakeGIF2
                     Dim GIFIMG10 As Image
                     '------- Magnify -------
 
-                    KHai3 = Keisu5 / Keisu3 * Keisu4 / Keisu6
+                    KHai3 = PicLogoWidth / PicGifWidth * PicGifImageWidth / PicLogoImageWidth
                     GIFIMG10 = Magnify(imgLogo, KHai3, InterpolationMode.HighQualityBicubic)
 
                     gr.DrawImage(GIFIMG10, Cpoint11)
@@ -258,7 +254,7 @@ Partial Public Class frmMakeGIF2
 
                 ' Depth 0 to 4 maps to 10 to 30 layers, which fits the 0 to 40 offset arrays. Any
                 ' other value keeps the previous ShadowDeepN.
-                Select Case stシャドー方向
+                Select Case ShadowDepth
                     Case 0
                         ShadowDeepN = 10
                     Case 1
@@ -273,8 +269,8 @@ Partial Public Class frmMakeGIF2
                 End Select
 
 
-                If stシャドー幅 > 0 Then
-                    Select Case stシャドー幅
+                If ShadowRound > 0 Then
+                    Select Case ShadowRound
                         Case 1
                             ' Layer 1 is the farthest from the text (offset -N) and layer N is the
                             ' nearest (offset -1). Cases 1 to 4 are diagonals and cases 5 and 6
@@ -313,21 +309,21 @@ Partial Public Class frmMakeGIF2
 
 
                     For ic = 1 To ShadowDeepN
-                        Select Case stシャドー方向
+                        Select Case ShadowDepth
 
                             Case 0
                                 ' Layer 1 gets the pure shadow colour, and each later layer moves
                                 ' 1/N closer to white. With N = 10 and a channel of 0, layer 10
                                 ' gets 229.5, which the conversion to Integer rounds to 230.
-                                myBrush2x(ic) = New SolidBrush(Color.FromArgb(255, sR(CInt(stシャドー色)) + (255 - sR(CInt(stシャドー色))) / ((10)) * (ic - 1), sG(CInt(stシャドー色)) + (255 - sG(CInt(stシャドー色))) / ((10)) * (ic - 1), sB(CInt(stシャドー色)) + (255 - sB(CInt(stシャドー色))) / ((10)) * (ic - 1)))
+                                myBrush2x(ic) = New SolidBrush(Color.FromArgb(255, sR(CInt(stシャドー色)) + (255 - sR(CInt(stシャドー色))) / 10 * (ic - 1), sG(CInt(stシャドー色)) + (255 - sG(CInt(stシャドー色))) / 10 * (ic - 1), sB(CInt(stシャドー色)) + (255 - sB(CInt(stシャドー色))) / 10 * (ic - 1)))
                             Case 1
-                                myBrush2x(ic) = New SolidBrush(Color.FromArgb(255, sR(CInt(stシャドー色)) + (255 - sR(CInt(stシャドー色))) / ((15)) * (ic - 1), sG(CInt(stシャドー色)) + (255 - sG(CInt(stシャドー色))) / ((15)) * (ic - 1), sB(CInt(stシャドー色)) + (255 - sB(CInt(stシャドー色))) / ((15)) * (ic - 1)))
+                                myBrush2x(ic) = New SolidBrush(Color.FromArgb(255, sR(CInt(stシャドー色)) + (255 - sR(CInt(stシャドー色))) / 15 * (ic - 1), sG(CInt(stシャドー色)) + (255 - sG(CInt(stシャドー色))) / 15 * (ic - 1), sB(CInt(stシャドー色)) + (255 - sB(CInt(stシャドー色))) / 15 * (ic - 1)))
                             Case 2
-                                myBrush2x(ic) = New SolidBrush(Color.FromArgb(255, sR(CInt(stシャドー色)) + (255 - sR(CInt(stシャドー色))) / ((20)) * (ic - 1), sG(CInt(stシャドー色)) + (255 - sG(CInt(stシャドー色))) / ((20)) * (ic - 1), sB(CInt(stシャドー色)) + (255 - sB(CInt(stシャドー色))) / ((20)) * (ic - 1)))
+                                myBrush2x(ic) = New SolidBrush(Color.FromArgb(255, sR(CInt(stシャドー色)) + (255 - sR(CInt(stシャドー色))) / 20 * (ic - 1), sG(CInt(stシャドー色)) + (255 - sG(CInt(stシャドー色))) / 20 * (ic - 1), sB(CInt(stシャドー色)) + (255 - sB(CInt(stシャドー色))) / 20 * (ic - 1)))
                             Case 3
-                                myBrush2x(ic) = New SolidBrush(Color.FromArgb(255, sR(CInt(stシャドー色)) + (255 - sR(CInt(stシャドー色))) / ((25)) * (ic - 1), sG(CInt(stシャドー色)) + (255 - sG(CInt(stシャドー色))) / ((25)) * (ic - 1), sB(CInt(stシャドー色)) + (255 - sB(CInt(stシャドー色))) / ((25)) * (ic - 1)))
+                                myBrush2x(ic) = New SolidBrush(Color.FromArgb(255, sR(CInt(stシャドー色)) + (255 - sR(CInt(stシャドー色))) / 25 * (ic - 1), sG(CInt(stシャドー色)) + (255 - sG(CInt(stシャドー色))) / 25 * (ic - 1), sB(CInt(stシャドー色)) + (255 - sB(CInt(stシャドー色))) / 25 * (ic - 1)))
                             Case 4
-                                myBrush2x(ic) = New SolidBrush(Color.FromArgb(255, sR(CInt(stシャドー色)) + (255 - sR(CInt(stシャドー色))) / ((30)) * (ic - 1), sG(CInt(stシャドー色)) + (255 - sG(CInt(stシャドー色))) / ((30)) * (ic - 1), sB(CInt(stシャドー色)) + (255 - sB(CInt(stシャドー色))) / ((30)) * (ic - 1)))
+                                myBrush2x(ic) = New SolidBrush(Color.FromArgb(255, sR(CInt(stシャドー色)) + (255 - sR(CInt(stシャドー色))) / 30 * (ic - 1), sG(CInt(stシャドー色)) + (255 - sG(CInt(stシャドー色))) / 30 * (ic - 1), sB(CInt(stシャドー色)) + (255 - sB(CInt(stシャドー色))) / 30 * (ic - 1)))
                             Case Else
                         End Select
                     Next ic

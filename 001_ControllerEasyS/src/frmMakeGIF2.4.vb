@@ -42,7 +42,6 @@ Partial Public Class frmMakeGIF2
         Dim j As Integer
         Dim MyCount As Integer
         Dim Fx, FY As Double
-        Dim myacolor1 As Color
         Me.Cursor = Cursors.WaitCursor
         Call KillData()
         ' From here a failing statement is skipped and the next one runs. A missing file or a
@@ -83,15 +82,13 @@ Partial Public Class frmMakeGIF2
         'Gif
         For Col = 1 To 141
             If ForeColor = Color_Kind(Col) Then
-                myacolor1 = Color_Code(Col)
-                CType(txGifFont10, System.Windows.Forms.TextBoxBase).ForeColor = myacolor1
+                txGifFont10.ForeColor = Color_Code(Col)
                 Exit For
             End If
         Next Col
         For Col = 1 To 141
             If BackColor = Color_Kind(Col) Then
-                myacolor1 = Color_Code(Col)
-                CType(txGifFont10, System.Windows.Forms.TextBoxBase).BackColor = myacolor1
+                txGifFont10.BackColor = Color_Code(Col)
                 Exit For
             End If
         Next Col
@@ -185,8 +182,8 @@ Partial Public Class frmMakeGIF2
             Else
                 f = New Font(txGifFont10.Font, txMsg.Font.Style)
             End If
-            myBrush = New SolidBrush(CType(txGifFont10, System.Windows.Forms.TextBoxBase).ForeColor)
-            myBrushB = New SolidBrush(CType(txGifFont10, System.Windows.Forms.TextBoxBase).BackColor)
+            myBrush = New SolidBrush(txGifFont10.ForeColor)
+            myBrushB = New SolidBrush(txGifFont10.BackColor)
             ' Start is the number of shadow copies: 10 plus 5 per depth step, so 10 to 30, which
             ' fits the 40-slot offset arrays. A depth outside 0 to 4 keeps Start from the previous
             ' frame, or 0 on the first frame, which draws no shadow.
@@ -329,7 +326,6 @@ Partial Public Class frmMakeGIF2
         Dim FY As Double
         Dim bmsource As Bitmap
         Dim MTime As Integer
-        Dim myacolor As Color
         '------------------
         On Error Resume Next
         Me.Cursor = Cursors.WaitCursor
@@ -347,15 +343,13 @@ Partial Public Class frmMakeGIF2
         BackColor = cmbBColor.Text
         For i = 1 To 141
             If ForeColor = Color_Kind(i) Then
-                myacolor = Color_Code(i)
-                CType(txGifFont10, System.Windows.Forms.TextBoxBase).ForeColor = myacolor
+                txGifFont10.ForeColor = Color_Code(i)
                 Exit For
             End If
         Next i
         For i = 1 To 141
             If BackColor = Color_Kind(i) Then
-                myacolor = Color_Code(i)
-                CType(txGifFont10, System.Windows.Forms.TextBoxBase).BackColor = myacolor
+                txGifFont10.BackColor = Color_Code(i)
                 Exit For
             End If
         Next i
@@ -476,8 +470,8 @@ Partial Public Class frmMakeGIF2
             Else
                 f = New Font(txGifFont10.Font, txMsg.Font.Style)
             End If
-            myBrush = New SolidBrush(CType(txGifFont10, System.Windows.Forms.TextBoxBase).ForeColor)
-            myBrushB = New SolidBrush(CType(txGifFont10, System.Windows.Forms.TextBoxBase).BackColor)
+            myBrush = New SolidBrush(txGifFont10.ForeColor)
+            myBrushB = New SolidBrush(txGifFont10.BackColor)
             Select Case ShadowDepth
                 Case 0 : Start = 10
                 Case 1 : Start = 15

@@ -26,7 +26,7 @@ Partial Public Class frmMakeGIF2
         Dim stMsg21, stColor21, stBColor21 As String
         Dim RateS21 As Double
         Dim stAC(40), stBD(40) As Integer
-        Dim stCTimea, stCTimeb As Integer
+        Dim ShadowColor, ShadowDeepN As Integer
 
         Dim g As Graphics
         Dim stx As Double
@@ -64,8 +64,6 @@ Partial Public Class frmMakeGIF2
             Dim imgX As Image = GIFOriginal
             picGif.Image = imgX
             T = imgX.Width
-            Dim T22 As Integer
-            T22 = imgX.Height
             picGif.Refresh()
 
             AnimeMax = AnimeMax + 1
@@ -89,10 +87,10 @@ Partial Public Class frmMakeGIF2
         CQ_DataM = msgNew
 
         ' Colour names are searched over indices 1 to 141 and the first match wins. If nothing
-        ' matches, stCTimea stays 0 and the text box colours keep their previous values.
+        ' matches, ShadowColor stays 0 and the text box colours keep their previous values.
         For i = 1 To 141
             If cmbSColor.Text = Color_Kind(i) Then
-                stCTimea = i
+                ShadowColor = i
                 Exit For
             End If
         Next
@@ -111,18 +109,18 @@ Partial Public Class frmMakeGIF2
             End If
         Next
 
-        Dim S3, S4, T3, T4, T41, S41 As Integer
+        Dim PicRXWidth, PicRXImageWidth, PicGifWidth, PicGifImageWidth, PicLogoImageWidth, PicLogoWidth As Integer
 
         ' These widths feed the overlay scale factors below. PicRX, picGif and PicLogo must each
         ' hold an image at this point.
-        S3 = PicRX.Width
-        S4 = PicRX.Image.Width
+        PicRXWidth = PicRX.Width
+        PicRXImageWidth = PicRX.Image.Width
 
-        T3 = picGif.Width
-        T4 = picGif.Image.Width
+        PicGifWidth = picGif.Width
+        PicGifImageWidth = picGif.Image.Width
 
-        S41 = PicLogo.Width
-        T41 = PicLogo.Image.Width
+        PicLogoWidth = PicLogo.Width
+        PicLogoImageWidth = PicLogo.Image.Width
 
         ' Pass 1 lays the first picture over the second and pass 2 does the reverse. n always
         ' equals j, so frame numbers run 1 to 10, then 11 to 20.
@@ -220,7 +218,7 @@ Partial Public Class frmMakeGIF2
                     ' This is the factor passed to Magnify: (PicRX box width / picGif box width) ×
                     ' (picGif image width / PicRX image width). For example, 80/320 × 640/160 =
                     ' 1.0.
-                    stx = S3 / T3 * T4 / S4
+                    stx = PicRXWidth / PicGifWidth * PicGifImageWidth / PicRXImageWidth
                     Dim Img2X As Image = Magnify(imgRX, stx, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic)
                     g.DrawImage(Img2X, pointw)
                     Dim Mypen As Pen
@@ -238,7 +236,7 @@ Partial Public Class frmMakeGIF2
                     ' frame.
                     T2 = Gif7Y * RateS21
                     Dim pointg As New System.Drawing.PointF(S2, T2)
-                    stx = S41 / T3 * T4 / T41
+                    stx = PicLogoWidth / PicGifWidth * PicGifImageWidth / PicLogoImageWidth
                     Dim Img3x As Image = Magnify(imgLogo, stx, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic)
                     g.DrawImage(Img3x, pointg)
 
@@ -256,54 +254,55 @@ Partial Public Class frmMakeGIF2
                 myBrushB = New SolidBrush(txGifFont10.BackColor)
 
                 ' stShadowD21 values 0 to 4 give 10, 15, 20, 25 or 30 shadow layers. Any other
-                ' value leaves stCTimeb as it was. stAC and stBD reach index 40, so 30 layers fit.
+                ' value leaves ShadowDeepN as it was. stAC and stBD reach index 40, so 30 layers
+                ' fit.
                 Select Case stShadowD21
                     Case 0
-                        stCTimeb = 10
+                        ShadowDeepN = 10
                     Case 1
-                        stCTimeb = 15
+                        ShadowDeepN = 15
                     Case 2
-                        stCTimeb = 20
+                        ShadowDeepN = 20
                     Case 3
-                        stCTimeb = 25
+                        ShadowDeepN = 25
                     Case 4
-                        stCTimeb = 30
+                        ShadowDeepN = 30
                 End Select
 
-                ' Layer 1 sits stCTimeb pixels from the text and the last layer sits 1 pixel away.
-                ' Cases 1 to 4 run diagonally: x and y negative; x negative, y positive; x
+                ' Layer 1 sits ShadowDeepN pixels from the text and the last layer sits 1 pixel
+                ' away. Cases 1 to 4 run diagonally: x and y negative; x negative, y positive; x
                 ' positive, y negative; both positive. Cases 5 and 6 run straight up or down. With
                 ' 10 layers, case 1 goes from (-10, -10) to (-1, -1).
                 Select Case stShadow21
                     Case 1
-                        For S = 1 To stCTimeb
-                            stAC(S) = 0 - (stCTimeb + 1) + S
-                            stBD(S) = 0 - (stCTimeb + 1) + S
+                        For S = 1 To ShadowDeepN
+                            stAC(S) = 0 - (ShadowDeepN + 1) + S
+                            stBD(S) = 0 - (ShadowDeepN + 1) + S
                         Next S
                     Case 2
-                        For S = 1 To stCTimeb
-                            stAC(S) = 0 - (stCTimeb + 1) + S
-                            stBD(S) = stCTimeb + 1 - S
+                        For S = 1 To ShadowDeepN
+                            stAC(S) = 0 - (ShadowDeepN + 1) + S
+                            stBD(S) = ShadowDeepN + 1 - S
                         Next S
                     Case 3
-                        For S = 1 To stCTimeb
-                            stAC(S) = stCTimeb + 1 - S
-                            stBD(S) = 0 - (stCTimeb + 1) + S
+                        For S = 1 To ShadowDeepN
+                            stAC(S) = ShadowDeepN + 1 - S
+                            stBD(S) = 0 - (ShadowDeepN + 1) + S
                         Next S
                     Case 4
-                        For S = 1 To stCTimeb
-                            stAC(S) = stCTimeb + 1 - S
-                            stBD(S) = stCTimeb + 1 - S
+                        For S = 1 To ShadowDeepN
+                            stAC(S) = ShadowDeepN + 1 - S
+                            stBD(S) = ShadowDeepN + 1 - S
                         Next S
                     Case 5
-                        For S = 1 To stCTimeb
+                        For S = 1 To ShadowDeepN
                             stAC(S) = 0
-                            stBD(S) = 0 - (stCTimeb + 1) + S
+                            stBD(S) = 0 - (ShadowDeepN + 1) + S
                         Next S
                     Case 6
-                        For S = 1 To stCTimeb
+                        For S = 1 To ShadowDeepN
                             stAC(S) = 0
-                            stBD(S) = stCTimeb + 1 - S
+                            stBD(S) = ShadowDeepN + 1 - S
                         Next S
                 End Select
 
@@ -311,37 +310,37 @@ Partial Public Class frmMakeGIF2
                 ' per layer, where n is the layer count, so the last layer stops short of white.
                 ' For c = 0 and 10 layers, layer 1 is 0 and layer 10 is 229.5, stored as 230.
                 If stShadow21 > 0 Then
-                    For S = 1 To stCTimeb
+                    For S = 1 To ShadowDeepN
                         Select Case stShadowD21
                             Case 0
                                 '10%
-                                stR = sR(stCTimea) + (255 - sR(stCTimea)) / 10 * (S - 1)
-                                stG = sG(stCTimea) + (255 - sG(stCTimea)) / 10 * (S - 1)
-                                stB = sB(stCTimea) + (255 - sB(stCTimea)) / 10 * (S - 1)
+                                stR = sR(ShadowColor) + (255 - sR(ShadowColor)) / 10 * (S - 1)
+                                stG = sG(ShadowColor) + (255 - sG(ShadowColor)) / 10 * (S - 1)
+                                stB = sB(ShadowColor) + (255 - sB(ShadowColor)) / 10 * (S - 1)
 
                             Case 1
                                 '15%
-                                stR = sR(stCTimea) + (255 - sR(stCTimea)) / 15 * (S - 1)
-                                stG = sG(stCTimea) + (255 - sG(stCTimea)) / 15 * (S - 1)
-                                stB = sB(stCTimea) + (255 - sB(stCTimea)) / 15 * (S - 1)
+                                stR = sR(ShadowColor) + (255 - sR(ShadowColor)) / 15 * (S - 1)
+                                stG = sG(ShadowColor) + (255 - sG(ShadowColor)) / 15 * (S - 1)
+                                stB = sB(ShadowColor) + (255 - sB(ShadowColor)) / 15 * (S - 1)
 
                             Case 2
                                 '20%
-                                stR = sR(stCTimea) + (255 - sR(stCTimea)) / 20 * (S - 1)
-                                stG = sG(stCTimea) + (255 - sG(stCTimea)) / 20 * (S - 1)
-                                stB = sB(stCTimea) + (255 - sB(stCTimea)) / 20 * (S - 1)
+                                stR = sR(ShadowColor) + (255 - sR(ShadowColor)) / 20 * (S - 1)
+                                stG = sG(ShadowColor) + (255 - sG(ShadowColor)) / 20 * (S - 1)
+                                stB = sB(ShadowColor) + (255 - sB(ShadowColor)) / 20 * (S - 1)
 
                             Case 3
                                 '25%
-                                stR = sR(stCTimea) + (255 - sR(stCTimea)) / 25 * (S - 1)
-                                stG = sG(stCTimea) + (255 - sG(stCTimea)) / 25 * (S - 1)
-                                stB = sB(stCTimea) + (255 - sB(stCTimea)) / 25 * (S - 1)
+                                stR = sR(ShadowColor) + (255 - sR(ShadowColor)) / 25 * (S - 1)
+                                stG = sG(ShadowColor) + (255 - sG(ShadowColor)) / 25 * (S - 1)
+                                stB = sB(ShadowColor) + (255 - sB(ShadowColor)) / 25 * (S - 1)
 
                             Case 4
                                 '30%
-                                stR = sR(stCTimea) + (255 - sR(stCTimea)) / 30 * (S - 1)
-                                stG = sG(stCTimea) + (255 - sG(stCTimea)) / 30 * (S - 1)
-                                stB = sB(stCTimea) + (255 - sB(stCTimea)) / 30 * (S - 1)
+                                stR = sR(ShadowColor) + (255 - sR(ShadowColor)) / 30 * (S - 1)
+                                stG = sG(ShadowColor) + (255 - sG(ShadowColor)) / 30 * (S - 1)
+                                stB = sB(ShadowColor) + (255 - sB(ShadowColor)) / 30 * (S - 1)
 
                         End Select
 
@@ -351,7 +350,7 @@ Partial Public Class frmMakeGIF2
 
                     ' Layers are drawn farthest first, so each nearer and lighter layer covers the
                     ' one before. All layers go down before the outline and the text.
-                    For S = 1 To stCTimeb
+                    For S = 1 To ShadowDeepN
                         g.DrawString(CQ_DataM, stFont, myBrush2x(S), S21 + stAC(S), T21 + stBD(S))
                     Next S
 
@@ -415,8 +414,8 @@ Partial Public Class frmMakeGIF2
         Dim stMsg21, stColor21, stBColor21 As String
         Dim RateS21 As Double
         Dim stAC(40), stBD(40) As Integer
-        Dim stCTimea, stCTimeb As Integer
-        Dim S3, S4, T3, T4, S41, T41 As Integer
+        Dim ShadowColor, ShadowDeepN As Integer
+        Dim PicRXWidth, PicRXImageWidth, PicGifWidth, PicGifImageWidth, PicLogoWidth, PicLogoImageWidth As Integer
         Dim S1, S5, T5, U1, U2 As Integer
         Dim stR, stG, stB As Integer
         Dim stImgNo As Integer
@@ -450,7 +449,7 @@ Partial Public Class frmMakeGIF2
 
         For i = 1 To 141
             If cmbSColor.Text = Color_Kind(i) Then
-                stCTimea = i
+                ShadowColor = i
                 Exit For
             End If
         Next
@@ -476,13 +475,13 @@ Partial Public Class frmMakeGIF2
         Dim n As Integer
         n = 0
 
-        S3 = PicRX.Width
-        S4 = PicRX.Image.Width
+        PicRXWidth = PicRX.Width
+        PicRXImageWidth = PicRX.Image.Width
 
-        T3 = picGif.Width
-        T4 = picGif.Image.Width
-        S41 = PicLogo.Width
-        T41 = PicLogo.Image.Width
+        PicGifWidth = picGif.Width
+        PicGifImageWidth = picGif.Image.Width
+        PicLogoWidth = PicLogo.Width
+        PicLogoImageWidth = PicLogo.Image.Width
 
 
         ' As in ScrollUD2, pass 2 swaps the two pictures.
@@ -561,7 +560,7 @@ Partial Public Class frmMakeGIF2
                     U1 = Gif6x * RateS21
                     U2 = Gif6Y * RateS21
                     Dim pointw As New System.Drawing.PointF(U1, U2)
-                    stx = S3 / T3 * T4 / S4
+                    stx = PicRXWidth / PicGifWidth * PicGifImageWidth / PicRXImageWidth
                     Dim Img2X As Image = Magnify(imgRX, stx, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic)
                     g.DrawImage(Img2X, pointw)
                     Dim Mypen As Pen
@@ -574,7 +573,7 @@ Partial Public Class frmMakeGIF2
                     U1 = Gif7x * RateS21
                     U2 = Gif7Y * RateS21
                     Dim pointg As New System.Drawing.PointF(U1, U2)
-                    stx = S41 / T3 * T4 / T41
+                    stx = PicLogoWidth / PicGifWidth * PicGifImageWidth / PicLogoImageWidth
                     Dim Img3x As Image = Magnify(imgLogo, stx, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic)
                     g.DrawImage(Img3x, pointg)
 
@@ -592,82 +591,82 @@ Partial Public Class frmMakeGIF2
 
                 Select Case stShadowD21
                     Case 0
-                        stCTimeb = 10
+                        ShadowDeepN = 10
                     Case 1
-                        stCTimeb = 15
+                        ShadowDeepN = 15
                     Case 2
-                        stCTimeb = 20
+                        ShadowDeepN = 20
                     Case 3
-                        stCTimeb = 25
+                        ShadowDeepN = 25
                     Case 4
-                        stCTimeb = 30
+                        ShadowDeepN = 30
                 End Select
 
                 Select Case stShadow21
                     Case 1
-                        For S = 1 To stCTimeb
-                            stAC(S) = 0 - (stCTimeb + 1) + S
-                            stBD(S) = 0 - (stCTimeb + 1) + S
+                        For S = 1 To ShadowDeepN
+                            stAC(S) = 0 - (ShadowDeepN + 1) + S
+                            stBD(S) = 0 - (ShadowDeepN + 1) + S
                         Next S
                     Case 2
-                        For S = 1 To stCTimeb
-                            stAC(S) = 0 - (stCTimeb + 1) + S
-                            stBD(S) = stCTimeb + 1 - S
+                        For S = 1 To ShadowDeepN
+                            stAC(S) = 0 - (ShadowDeepN + 1) + S
+                            stBD(S) = ShadowDeepN + 1 - S
                         Next S
                     Case 3
-                        For S = 1 To stCTimeb
-                            stAC(S) = stCTimeb + 1 - S
-                            stBD(S) = 0 - (stCTimeb + 1) + S
+                        For S = 1 To ShadowDeepN
+                            stAC(S) = ShadowDeepN + 1 - S
+                            stBD(S) = 0 - (ShadowDeepN + 1) + S
                         Next S
                     Case 4
-                        For S = 1 To stCTimeb
-                            stAC(S) = stCTimeb + 1 - S
-                            stBD(S) = stCTimeb + 1 - S
+                        For S = 1 To ShadowDeepN
+                            stAC(S) = ShadowDeepN + 1 - S
+                            stBD(S) = ShadowDeepN + 1 - S
                         Next S
                     Case 5
-                        For S = 1 To stCTimeb
+                        For S = 1 To ShadowDeepN
                             stAC(S) = 0
-                            stBD(S) = 0 - (stCTimeb + 1) + S
+                            stBD(S) = 0 - (ShadowDeepN + 1) + S
                         Next S
                     Case 6
-                        For S = 1 To stCTimeb
+                        For S = 1 To ShadowDeepN
                             stAC(S) = 0
-                            stBD(S) = stCTimeb + 1 - S
+                            stBD(S) = ShadowDeepN + 1 - S
                         Next S
                 End Select
 
                 If stShadow21 > 0 Then
-                    For S = 1 To stCTimeb
+                    For S = 1 To ShadowDeepN
                         Select Case stShadowD21
                             Case 0
                                 '10%
-                                stR = sR(stCTimea) + (255 - sR(stCTimea)) / 10 * (S - 1)
-                                stG = sG(stCTimea) + (255 - sG(stCTimea)) / 10 * (S - 1)
-                                stB = sB(stCTimea) + (255 - sB(stCTimea)) / 10 * (S - 1)
+                                stR = sR(ShadowColor) + (255 - sR(ShadowColor)) / 10 * (S - 1)
+                                stG = sG(ShadowColor) + (255 - sG(ShadowColor)) / 10 * (S - 1)
+                                stB = sB(ShadowColor) + (255 - sB(ShadowColor)) / 10 * (S - 1)
 
                             Case 1
                                 '15%
-                                stR = sR(stCTimea) + (255 - sR(stCTimea)) / 15 * (S - 1)
-                                stG = sG(stCTimea) + (255 - sG(stCTimea)) / 15 * (S - 1)
-                                stB = sB(stCTimea) + (255 - sB(stCTimea)) / 15 * (S - 1)
+                                stR = sR(ShadowColor) + (255 - sR(ShadowColor)) / 15 * (S - 1)
+                                stG = sG(ShadowColor) + (255 - sG(ShadowColor)) / 15 * (S - 1)
+                                stB = sB(ShadowColor) + (255 - sB(ShadowColor)) / 15 * (S - 1)
 
                             Case 2
                                 '20%
-                                stR = sR(stCTimea) + (255 - sR(stCTimea)) / 20 * (S - 1)
-                                stG = sG(stCTimea) + (255 - sG(stCTimea)) / 20 * (S - 1)
-                                stB = sB(stCTimea) + (255 - sB(stCTimea)) / 20 * (S - 1)
+                                stR = sR(ShadowColor) + (255 - sR(ShadowColor)) / 20 * (S - 1)
+                                stG = sG(ShadowColor) + (255 - sG(ShadowColor)) / 20 * (S - 1)
+                                stB = sB(ShadowColor) + (255 - sB(ShadowColor)) / 20 * (S - 1)
 
                             Case 3
                                 '25%
-                                stR = sR(stCTimea) + (255 - sR(stCTimea)) / 25 * (S - 1)
-                                stG = sG(stCTimea) + (255 - sG(stCTimea)) / 25 * (S - 1)
-                                stB = sB(stCTimea) + (255 - sB(stCTimea)) / 25 * (S - 1)
+                                stR = sR(ShadowColor) + (255 - sR(ShadowColor)) / 25 * (S - 1)
+                                stG = sG(ShadowColor) + (255 - sG(ShadowColor)) / 25 * (S - 1)
+                                stB = sB(ShadowColor) + (255 - sB(ShadowColor)) / 25 * (S - 1)
 
                             Case 4
                                 '30%
-                                stR = sR(stCTimea) + (255 - sR(stCTimea)) / 30 * (S - 1)
-                                stG = sG(stCTimea) + (255 - sG(stCTimea)) / 30 * (S - 1)
-                                stB = sB(stCTimea) + (255 - sB(stCTimea)) / 30 * (S - 1)
+                                stR = sR(ShadowColor) + (255 - sR(ShadowColor)) / 30 * (S - 1)
+                                stG = sG(ShadowColor) + (255 - sG(ShadowColor)) / 30 * (S - 1)
+                                stB = sB(ShadowColor) + (255 - sB(ShadowColor)) / 30 * (S - 1)
 
                         End Select
 
@@ -675,7 +674,7 @@ Partial Public Class frmMakeGIF2
                     Next S
 
 
-                    For S = 1 To stCTimeb
+                    For S = 1 To ShadowDeepN
                         g.DrawString(CQ_DataM, stFont, myBrush2x(S), S21 + stAC(S), T21 + stBD(S))
                     Next S
 

@@ -53,16 +53,14 @@ Partial Public Class frmMakeGIF2
         ' text box keeps its previous fore colour, and the same holds for the back colour below.
         For iRow = 1 To 141
             If NowFColor = Color_Kind(iRow) Then
-                Dim nowColor As System.Drawing.Color = Color_Code(iRow)
-                txGifFont10.ForeColor = nowColor
+                txGifFont10.ForeColor = Color_Code(iRow)
                 Exit For
             End If
         Next iRow
 
         For iRow = 1 To 141
             If NowBColor = Color_Kind(iRow) Then
-                Dim nowColor As System.Drawing.Color = Color_Code(iRow)
-                txGifFont10.BackColor = nowColor
+                txGifFont10.BackColor = Color_Code(iRow)
                 Exit For
             End If
         Next iRow
@@ -273,21 +271,21 @@ Partial Public Class frmMakeGIF2
                 ' The crop is symmetric about the centre and as tall as this frame's photo. For
                 ' example, 1920 - 2 × 600 = 720.
                 CutWidth = GIFImg.Width - NowX * 2
-                Dim X As New Bitmap(CutWidth, CutHeight)
-                Dim Y As Graphics = Graphics.FromImage(X)
+                Dim CutBitmap As New Bitmap(CutWidth, CutHeight)
+                Dim CutGraphics As Graphics = Graphics.FromImage(CutBitmap)
 
                 Dim rect As Rectangle = New Rectangle(NowX, NowGif6Y, CutWidth, CutHeight)
 
                 Dim destrect As Rectangle = New Rectangle(0, 0, rect.Width, rect.Height)
-                Y.DrawImage(GIFImg, destrect, rect, GraphicsUnit.Pixel)
-                Y.Dispose()
+                CutGraphics.DrawImage(GIFImg, destrect, rect, GraphicsUnit.Pixel)
+                CutGraphics.Dispose()
 
                 picGif.Image = GIFImg
                 ' Str puts a leading space before positive numbers, and Trim removes it, giving
                 ' AnimeData2.jpg to AnimeData7.jpg.
                 SaveName = DirGifData + "AnimeData" + Trim(Str(I + 1)) + ".jpg"
-                X.Save(SaveName, ImageFormat.Jpeg)
-                X.Dispose()
+                CutBitmap.Save(SaveName, ImageFormat.Jpeg)
+                CutBitmap.Dispose()
                 picGif.Refresh()
             Else
                 picGif.Image = GIFImg

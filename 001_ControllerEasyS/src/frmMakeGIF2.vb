@@ -115,11 +115,11 @@ Partial Public Class frmMakeGIF2
 
             'RX(6)ロゴ(7)文字列描画
             Dim PicRXWidth, PicRXImageWidth As Integer
-            Dim Compw2 As Integer, CompwLogo As Integer
+            Dim PicGifWidth As Integer, PicGifImageWidth As Integer
             PicRXWidth = PicRX.Width '1/6
             PicRXImageWidth = PicRX.Image.Width
-            Compw2 = picGif.Width
-            CompwLogo = picGif.Image.Width
+            PicGifWidth = picGif.Width
+            PicGifImageWidth = picGif.Image.Width
 
             Dim PicLogoWidth, PicLogoImageWidth As Integer
             PicLogoWidth = PicLogo.Width '1/6
@@ -139,7 +139,7 @@ Partial Public Class frmMakeGIF2
                 ' Gives the overlay the same share of the full image as PicRX has of the preview.
                 ' For PicRX 80 wide, preview 480, image 1920 and RX picture 200 wide: 80 / 480 *
                 ' 1920 / 200 = 1.6, so it is drawn 320 wide, one sixth of 1920.
-                Dim rateRX As Double = PicRXWidth / Compw2 * CompwLogo / PicRXImageWidth
+                Dim rateRX As Double = PicRXWidth / PicGifWidth * PicGifImageWidth / PicRXImageWidth
                 Dim imgRX2x As Image
                 imgRX2x = Magnify(imgRX, rateRX, Drawing2D.InterpolationMode.HighQualityBicubic)
 
@@ -159,7 +159,7 @@ Partial Public Class frmMakeGIF2
                 posY = Gif7Y * ReduceRate
                 Dim point2 As New System.Drawing.PointF(CSng(posX), CSng(posY)) '文字列の描画開始位置
 
-                rateLogo = PicLogoWidth / Compw2 * CompwLogo / PicLogoImageWidth
+                rateLogo = PicLogoWidth / PicGifWidth * PicGifImageWidth / PicLogoImageWidth
                 imgLogo2x = Magnify(imgLogo, rateLogo, Drawing2D.InterpolationMode.HighQualityBicubic)
                 obj.DrawImage(imgLogo2x, point2)
 
